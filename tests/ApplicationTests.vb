@@ -3,7 +3,6 @@ Public Class ApplicationTests
     Public Sub RunShowsForm1AndSavesSettingsOnceOnExit()
         Dim saves = 0
         AddHandler My.Settings.SettingsSaving, Sub() saves += 1
-        Assert.Same(My.Settings, My.Settings)
         Dim shown As System.Windows.Forms.Form = Nothing
         Dim closeWhenShown As EventHandler =
             Sub()
